@@ -1,0 +1,741 @@
+Partial Class frmMain2
+    Inherits System.Windows.Forms.Form
+
+    'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
+    'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
+    'Ne la modifiez pas à l'aide de l'éditeur de code.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain2))
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.cmdMenu_Order = New Namtuk.MyCommandButtonNET
+        Me.cmdQuit = New Namtuk.MyCommandButtonNET
+        Me.cmdMenu_AppearanceV1 = New Namtuk.MyCommandButtonNET
+        Me.cmdMenu_More = New Namtuk.MyCommandButtonNET
+        Me.cmdMenu_ToolTip = New Namtuk.MyCommandButtonNET
+        Me.cmdMenu_Text = New Namtuk.MyCommandButtonNET
+        Me.cmdMenu_Images = New Namtuk.MyCommandButtonNET
+        Me.cmdMenu_Type = New Namtuk.MyCommandButtonNET
+        Me.cmdMenu_AppearanceV2 = New Namtuk.MyCommandButtonNET
+        Me.cmdMenu_Main = New Namtuk.MyCommandButtonNET
+        Me.pnlAppearanceV1 = New System.Windows.Forms.Panel
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.MyCommandButtonNET50 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET51 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET52 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET53 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET54 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET55 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET56 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET57 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET58 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET59 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET60 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET61 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET62 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET63 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET64 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET65 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET66 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET67 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET68 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET69 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET70 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET71 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET72 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET73 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET74 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET75 = New Namtuk.MyCommandButtonNET
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.pnlAppearanceV2 = New System.Windows.Forms.Panel
+        Me.Panel3 = New System.Windows.Forms.Panel
+        Me.MyCommandButtonNET11 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET10 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET9 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET6 = New Namtuk.MyCommandButtonNET
+        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.MyCommandButtonNET4 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET3 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET2 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET1 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET28 = New Namtuk.MyCommandButtonNET
+        Me.cmdOutlook4 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET26 = New Namtuk.MyCommandButtonNET
+        Me.cmdOutlook2 = New Namtuk.MyCommandButtonNET
+        Me.cmdOutlook3 = New Namtuk.MyCommandButtonNET
+        Me.cmdOutlook1 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET22 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET23 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET24 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET25 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET21 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButtonNET7 = New Namtuk.MyCommandButtonNET
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.pnlOther = New System.Windows.Forms.Panel
+        Me.lblOther_Try = New System.Windows.Forms.Label
+        Me.lblOther_List = New System.Windows.Forms.Label
+        Me.pnlMain = New System.Windows.Forms.Panel
+        Me.lblMain_Source = New System.Windows.Forms.LinkLabel
+        Me.lblMain_Intro = New System.Windows.Forms.Label
+        Me.pnlText = New System.Windows.Forms.Panel
+        Me.MyCommandButton40 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButton39 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButton33 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButton34 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButton35 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButton36 = New Namtuk.MyCommandButtonNET
+        Me.lblText_Intro = New System.Windows.Forms.Label
+        Me.pnlToolTip = New System.Windows.Forms.Panel
+        Me.MyCommandButton42 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButton41 = New Namtuk.MyCommandButtonNET
+        Me.lblToolTip_Intro = New System.Windows.Forms.Label
+        Me.pnlMode = New System.Windows.Forms.Panel
+        Me.cmdDropDown4 = New Namtuk.MyCommandButtonNET
+        Me.cmdDropDown3 = New Namtuk.MyCommandButtonNET
+        Me.cmdDropDown2 = New Namtuk.MyCommandButtonNET
+        Me.cmdDropDown1 = New Namtuk.MyCommandButtonNET
+        Me.lblMode_DropDown = New System.Windows.Forms.Label
+        Me.MyCommandButton19 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButton18 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButton17 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButton16 = New Namtuk.MyCommandButtonNET
+        Me.lblMode_Toggle = New System.Windows.Forms.Label
+        Me.lblMode_Intro = New System.Windows.Forms.Label
+        Me.pnlImage = New System.Windows.Forms.Panel
+        Me.lblImage_Position = New System.Windows.Forms.Label
+        Me.MyCommandButton32 = New Namtuk.MyCommandButtonNET
+        Me.MyCommandButton30 = New Namtuk.MyCommandButtonNET
+        Me.lblImage_Strech = New System.Windows.Forms.Label
+        Me.MyCommandButton24 = New Namtuk.MyCommandButtonNET
+        Me.lblImage_Effects = New System.Windows.Forms.Label
+        Me.MyCommandButton38 = New Namtuk.MyCommandButtonNET
+        Me.lblImage_States = New System.Windows.Forms.Label
+        Me.lblImage_Intro = New System.Windows.Forms.Label
+        Me.Panel1.SuspendLayout()
+        Me.pnlAppearanceV1.SuspendLayout()
+        Me.pnlAppearanceV2.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.pnlOther.SuspendLayout()
+        Me.pnlMain.SuspendLayout()
+        Me.pnlText.SuspendLayout()
+        Me.pnlToolTip.SuspendLayout()
+        Me.pnlMode.SuspendLayout()
+        Me.pnlImage.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Panel1
+        '
+        Me.Panel1.BackgroundImage = CType(resources.GetObject("Panel1.BackgroundImage"), System.Drawing.Image)
+        Me.Panel1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.Panel1.Controls.Add(Me.cmdMenu_Order)
+        Me.Panel1.Controls.Add(Me.cmdQuit)
+        Me.Panel1.Controls.Add(Me.cmdMenu_AppearanceV1)
+        Me.Panel1.Controls.Add(Me.cmdMenu_More)
+        Me.Panel1.Controls.Add(Me.cmdMenu_ToolTip)
+        Me.Panel1.Controls.Add(Me.cmdMenu_Text)
+        Me.Panel1.Controls.Add(Me.cmdMenu_Images)
+        Me.Panel1.Controls.Add(Me.cmdMenu_Type)
+        Me.Panel1.Controls.Add(Me.cmdMenu_AppearanceV2)
+        Me.Panel1.Controls.Add(Me.cmdMenu_Main)
+        Me.Panel1.Location = New System.Drawing.Point(0, 0)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(169, 473)
+        Me.Panel1.TabIndex = 30
+        '
+        'cmdMenu_Order
+        '
+        Me.cmdMenu_Order.Appearance = Namtuk.MyCommandButtonNET.ecAppearance.flat_black
+        Me.cmdMenu_Order.AppearanceMode = Namtuk.MyCommandButtonNET.ecAppearanceMode.Standard
+        Me.cmdMenu_Order.AppearanceTheme = Namtuk.MyCommandButtonNET.ecAppearanceThemes.ecRecentBack
+        Me.cmdMenu_Order.BackColor = System.Drawing.Color.FromArgb(CType(CType(248, Byte), Integer), CType(CType(155, Byte), Integer), CType(CType(27, Byte), Integer))
+        Me.cmdMenu_Order.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(91, Byte), Integer))
+        Me.cmdMenu_Order.BackColorDown = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(5, Byte), Integer))
+        Me.cmdMenu_Order.BackColorFocus = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(103, Byte), Integer))
+        Me.cmdMenu_Order.BackColorOver = System.Drawing.Color.FromArgb(CType(CType(246, Byte), Integer), CType(CType(159, Byte), Integer), CType(CType(21, Byte), Integer))
+        Me.cmdMenu_Order.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.cmdMenu_Order.BorderColor = System.Drawing.Color.FromArgb(CType(CType(196, Byte), Integer), CType(CType(98, Byte), Integer), CType(CType(17, Byte), Integer))
+        Me.cmdMenu_Order.BorderDrawEvent = Namtuk.MyCommandButtonNET.ecEvents.Standard
+        Me.cmdMenu_Order.DefaultThemes = Namtuk.MyCommandButtonNET.ecAppearanceThemesDefault.bureau_blue_gold
+        Me.cmdMenu_Order.Depth = CType(2, Short)
+        Me.cmdMenu_Order.DepthEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Order.DepthMode = Namtuk.MyCommandButtonNET.ecDepthMode.All_3D
+        Me.cmdMenu_Order.DropDownPicture = Nothing
+        Me.cmdMenu_Order.DropDownWidth = CType(18, Short)
+        Me.cmdMenu_Order.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdMenu_Order.ForeColor = System.Drawing.Color.Black
+        Me.cmdMenu_Order.ForeColorDisabled = System.Drawing.SystemColors.GrayText
+        Me.cmdMenu_Order.ForeColorDown = System.Drawing.Color.White
+        Me.cmdMenu_Order.ForeColorFocus = System.Drawing.Color.White
+        Me.cmdMenu_Order.ForeColorOver = System.Drawing.Color.White
+        Me.cmdMenu_Order.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.cmdMenu_Order.GradientType = Namtuk.MyCommandButtonNET.ecGradientType.back_single
+        Me.cmdMenu_Order.Image = Nothing
+        Me.cmdMenu_Order.ImageDisabled = Nothing
+        Me.cmdMenu_Order.ImageDisabledFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Order.ImageDown = Nothing
+        Me.cmdMenu_Order.ImageDownFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Order.ImageEffect = Namtuk.MyCommandButtonNET.ecImageEffect.none
+        Me.cmdMenu_Order.ImageEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Order.ImageFocus = Nothing
+        Me.cmdMenu_Order.ImageFocusFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Order.ImageOffset = New System.Drawing.Point(0, 0)
+        Me.cmdMenu_Order.ImageOver = Nothing
+        Me.cmdMenu_Order.ImageOverFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Order.Location = New System.Drawing.Point(12, 357)
+        Me.cmdMenu_Order.Name = "cmdMenu_Order"
+        Me.cmdMenu_Order.ShowFocus = False
+        Me.cmdMenu_Order.Size = New System.Drawing.Size(138, 27)
+        Me.cmdMenu_Order.SoundEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Order.SoundSystem = Namtuk.MyCommandButtonNET.ecSoundSystem.PlaySound_File
+        Me.cmdMenu_Order.TabIndex = 40
+        Me.cmdMenu_Order.Text = "Get prices list"
+        Me.cmdMenu_Order.TextEffect = Namtuk.MyCommandButtonNET.ecTextEffect.none
+        Me.cmdMenu_Order.TextEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Order.TextEffectSize = 1.0!
+        Me.cmdMenu_Order.TextFadeCycle = -1
+        Me.cmdMenu_Order.TextFadeEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Order.TextFadeSpeed = CType(10, Short)
+        Me.cmdMenu_Order.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.cmdMenu_Order.TextOffset = New System.Drawing.Point(0, 0)
+        Me.cmdMenu_Order.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info
+        Me.cmdMenu_Order.ToolTipStyle = Namtuk.MyCommandButtonNET.emTooltipStyle.ToolTip
+        Me.cmdMenu_Order.UseVisualStyleBackColor = False
+        '
+        'cmdQuit
+        '
+        Me.cmdQuit.Appearance = Namtuk.MyCommandButtonNET.ecAppearance.flat_black
+        Me.cmdQuit.AppearanceMode = Namtuk.MyCommandButtonNET.ecAppearanceMode.Standard
+        Me.cmdQuit.AppearanceTheme = Namtuk.MyCommandButtonNET.ecAppearanceThemes.ecRecentBack
+        Me.cmdQuit.BackColor = System.Drawing.Color.FromArgb(CType(CType(248, Byte), Integer), CType(CType(155, Byte), Integer), CType(CType(27, Byte), Integer))
+        Me.cmdQuit.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(91, Byte), Integer))
+        Me.cmdQuit.BackColorDown = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(5, Byte), Integer))
+        Me.cmdQuit.BackColorFocus = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(103, Byte), Integer))
+        Me.cmdQuit.BackColorOver = System.Drawing.Color.FromArgb(CType(CType(246, Byte), Integer), CType(CType(159, Byte), Integer), CType(CType(21, Byte), Integer))
+        Me.cmdQuit.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.cmdQuit.BorderColor = System.Drawing.Color.FromArgb(CType(CType(196, Byte), Integer), CType(CType(98, Byte), Integer), CType(CType(17, Byte), Integer))
+        Me.cmdQuit.BorderDrawEvent = Namtuk.MyCommandButtonNET.ecEvents.Standard
+        Me.cmdQuit.DefaultThemes = Namtuk.MyCommandButtonNET.ecAppearanceThemesDefault.bureau_blue_gold
+        Me.cmdQuit.Depth = CType(2, Short)
+        Me.cmdQuit.DepthEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdQuit.DepthMode = Namtuk.MyCommandButtonNET.ecDepthMode.All_3D
+        Me.cmdQuit.DropDownPicture = Nothing
+        Me.cmdQuit.DropDownWidth = CType(18, Short)
+        Me.cmdQuit.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdQuit.ForeColor = System.Drawing.Color.Black
+        Me.cmdQuit.ForeColorDisabled = System.Drawing.SystemColors.GrayText
+        Me.cmdQuit.ForeColorDown = System.Drawing.Color.White
+        Me.cmdQuit.ForeColorFocus = System.Drawing.Color.White
+        Me.cmdQuit.ForeColorOver = System.Drawing.Color.White
+        Me.cmdQuit.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.cmdQuit.GradientType = Namtuk.MyCommandButtonNET.ecGradientType.back_single
+        Me.cmdQuit.Image = Nothing
+        Me.cmdQuit.ImageDisabled = Nothing
+        Me.cmdQuit.ImageDisabledFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdQuit.ImageDown = Nothing
+        Me.cmdQuit.ImageDownFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdQuit.ImageEffect = Namtuk.MyCommandButtonNET.ecImageEffect.none
+        Me.cmdQuit.ImageEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdQuit.ImageFocus = Nothing
+        Me.cmdQuit.ImageFocusFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdQuit.ImageOffset = New System.Drawing.Point(0, 0)
+        Me.cmdQuit.ImageOver = Nothing
+        Me.cmdQuit.ImageOverFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdQuit.Location = New System.Drawing.Point(12, 390)
+        Me.cmdQuit.Name = "cmdQuit"
+        Me.cmdQuit.ShowFocus = False
+        Me.cmdQuit.Size = New System.Drawing.Size(138, 27)
+        Me.cmdQuit.SoundEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdQuit.SoundSystem = Namtuk.MyCommandButtonNET.ecSoundSystem.PlaySound_File
+        Me.cmdQuit.TabIndex = 39
+        Me.cmdQuit.Text = "Quit"
+        Me.cmdQuit.TextEffect = Namtuk.MyCommandButtonNET.ecTextEffect.none
+        Me.cmdQuit.TextEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdQuit.TextEffectSize = 1.0!
+        Me.cmdQuit.TextFadeCycle = -1
+        Me.cmdQuit.TextFadeEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdQuit.TextFadeSpeed = CType(10, Short)
+        Me.cmdQuit.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.cmdQuit.TextOffset = New System.Drawing.Point(0, 0)
+        Me.cmdQuit.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info
+        Me.cmdQuit.ToolTipStyle = Namtuk.MyCommandButtonNET.emTooltipStyle.ToolTip
+        Me.cmdQuit.UseVisualStyleBackColor = False
+        '
+        'cmdMenu_AppearanceV1
+        '
+        Me.cmdMenu_AppearanceV1.Appearance = Namtuk.MyCommandButtonNET.ecAppearance.flat_black
+        Me.cmdMenu_AppearanceV1.AppearanceMode = Namtuk.MyCommandButtonNET.ecAppearanceMode.Check
+        Me.cmdMenu_AppearanceV1.AppearanceTheme = Namtuk.MyCommandButtonNET.ecAppearanceThemes.ecRecentBack
+        Me.cmdMenu_AppearanceV1.BackColor = System.Drawing.Color.FromArgb(CType(CType(179, Byte), Integer), CType(CType(4, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.cmdMenu_AppearanceV1.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(107, Byte), Integer), CType(CType(152, Byte), Integer))
+        Me.cmdMenu_AppearanceV1.BackColorDown = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(121, Byte), Integer))
+        Me.cmdMenu_AppearanceV1.BackColorFocus = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(121, Byte), Integer))
+        Me.cmdMenu_AppearanceV1.BackColorOver = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(121, Byte), Integer))
+        Me.cmdMenu_AppearanceV1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.cmdMenu_AppearanceV1.BorderColor = System.Drawing.Color.FromArgb(CType(CType(148, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(63, Byte), Integer))
+        Me.cmdMenu_AppearanceV1.BorderDrawEvent = Namtuk.MyCommandButtonNET.ecEvents.Standard
+        Me.cmdMenu_AppearanceV1.DefaultThemes = Namtuk.MyCommandButtonNET.ecAppearanceThemesDefault.bureau_blue_gold
+        Me.cmdMenu_AppearanceV1.Depth = CType(2, Short)
+        Me.cmdMenu_AppearanceV1.DepthEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_AppearanceV1.DepthMode = Namtuk.MyCommandButtonNET.ecDepthMode.All_3D
+        Me.cmdMenu_AppearanceV1.DropDownPicture = Nothing
+        Me.cmdMenu_AppearanceV1.DropDownWidth = CType(18, Short)
+        Me.cmdMenu_AppearanceV1.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdMenu_AppearanceV1.ForeColor = System.Drawing.Color.Black
+        Me.cmdMenu_AppearanceV1.ForeColorDisabled = System.Drawing.SystemColors.GrayText
+        Me.cmdMenu_AppearanceV1.ForeColorDown = System.Drawing.Color.White
+        Me.cmdMenu_AppearanceV1.ForeColorFocus = System.Drawing.SystemColors.ControlText
+        Me.cmdMenu_AppearanceV1.ForeColorOver = System.Drawing.SystemColors.ControlText
+        Me.cmdMenu_AppearanceV1.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.cmdMenu_AppearanceV1.GradientType = Namtuk.MyCommandButtonNET.ecGradientType.back_single
+        Me.cmdMenu_AppearanceV1.Image = Nothing
+        Me.cmdMenu_AppearanceV1.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.cmdMenu_AppearanceV1.ImageDisabled = Nothing
+        Me.cmdMenu_AppearanceV1.ImageDisabledFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_AppearanceV1.ImageDown = Nothing
+        Me.cmdMenu_AppearanceV1.ImageDownFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_AppearanceV1.ImageEffect = Namtuk.MyCommandButtonNET.ecImageEffect.none
+        Me.cmdMenu_AppearanceV1.ImageEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_AppearanceV1.ImageFocus = Nothing
+        Me.cmdMenu_AppearanceV1.ImageFocusFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_AppearanceV1.ImageOffset = New System.Drawing.Point(-10, 0)
+        Me.cmdMenu_AppearanceV1.ImageOver = Nothing
+        Me.cmdMenu_AppearanceV1.ImageOverFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_AppearanceV1.Location = New System.Drawing.Point(0, 126)
+        Me.cmdMenu_AppearanceV1.Margin = New System.Windows.Forms.Padding(0)
+        Me.cmdMenu_AppearanceV1.Name = "cmdMenu_AppearanceV1"
+        Me.cmdMenu_AppearanceV1.ShowFocus = False
+        Me.cmdMenu_AppearanceV1.Size = New System.Drawing.Size(169, 37)
+        Me.cmdMenu_AppearanceV1.SoundEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_AppearanceV1.SoundSystem = Namtuk.MyCommandButtonNET.ecSoundSystem.PlaySound_File
+        Me.cmdMenu_AppearanceV1.TabIndex = 38
+        Me.cmdMenu_AppearanceV1.Text = "Appearances"
+        Me.cmdMenu_AppearanceV1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.cmdMenu_AppearanceV1.TextEffect = Namtuk.MyCommandButtonNET.ecTextEffect.none
+        Me.cmdMenu_AppearanceV1.TextEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_AppearanceV1.TextEffectSize = 1.0!
+        Me.cmdMenu_AppearanceV1.TextFadeCycle = -1
+        Me.cmdMenu_AppearanceV1.TextFadeEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_AppearanceV1.TextFadeSpeed = CType(10, Short)
+        Me.cmdMenu_AppearanceV1.TextOffset = New System.Drawing.Point(5, 0)
+        Me.cmdMenu_AppearanceV1.ToggleValue = True
+        Me.cmdMenu_AppearanceV1.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info
+        Me.cmdMenu_AppearanceV1.ToolTipStyle = Namtuk.MyCommandButtonNET.emTooltipStyle.ToolTip
+        Me.cmdMenu_AppearanceV1.UseVisualStyleBackColor = False
+        '
+        'cmdMenu_More
+        '
+        Me.cmdMenu_More.Appearance = Namtuk.MyCommandButtonNET.ecAppearance.flat_black
+        Me.cmdMenu_More.AppearanceMode = Namtuk.MyCommandButtonNET.ecAppearanceMode.Check
+        Me.cmdMenu_More.AppearanceTheme = Namtuk.MyCommandButtonNET.ecAppearanceThemes.ecRecentBack
+        Me.cmdMenu_More.BackColor = System.Drawing.Color.FromArgb(CType(CType(248, Byte), Integer), CType(CType(155, Byte), Integer), CType(CType(27, Byte), Integer))
+        Me.cmdMenu_More.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(91, Byte), Integer))
+        Me.cmdMenu_More.BackColorDown = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(5, Byte), Integer))
+        Me.cmdMenu_More.BackColorFocus = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(103, Byte), Integer))
+        Me.cmdMenu_More.BackColorOver = System.Drawing.Color.FromArgb(CType(CType(246, Byte), Integer), CType(CType(159, Byte), Integer), CType(CType(21, Byte), Integer))
+        Me.cmdMenu_More.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.cmdMenu_More.BorderColor = System.Drawing.Color.FromArgb(CType(CType(196, Byte), Integer), CType(CType(98, Byte), Integer), CType(CType(17, Byte), Integer))
+        Me.cmdMenu_More.BorderDrawEvent = Namtuk.MyCommandButtonNET.ecEvents.Standard
+        Me.cmdMenu_More.DefaultThemes = Namtuk.MyCommandButtonNET.ecAppearanceThemesDefault.bureau_blue_gold
+        Me.cmdMenu_More.Depth = CType(2, Short)
+        Me.cmdMenu_More.DepthEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_More.DepthMode = Namtuk.MyCommandButtonNET.ecDepthMode.All_3D
+        Me.cmdMenu_More.DropDownPicture = Nothing
+        Me.cmdMenu_More.DropDownWidth = CType(18, Short)
+        Me.cmdMenu_More.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdMenu_More.ForeColor = System.Drawing.Color.Black
+        Me.cmdMenu_More.ForeColorDisabled = System.Drawing.SystemColors.GrayText
+        Me.cmdMenu_More.ForeColorDown = System.Drawing.Color.White
+        Me.cmdMenu_More.ForeColorFocus = System.Drawing.Color.White
+        Me.cmdMenu_More.ForeColorOver = System.Drawing.Color.White
+        Me.cmdMenu_More.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.cmdMenu_More.GradientType = Namtuk.MyCommandButtonNET.ecGradientType.back_single
+        Me.cmdMenu_More.Image = Nothing
+        Me.cmdMenu_More.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.cmdMenu_More.ImageDisabled = Nothing
+        Me.cmdMenu_More.ImageDisabledFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_More.ImageDown = Nothing
+        Me.cmdMenu_More.ImageDownFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_More.ImageEffect = Namtuk.MyCommandButtonNET.ecImageEffect.none
+        Me.cmdMenu_More.ImageEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_More.ImageFocus = Nothing
+        Me.cmdMenu_More.ImageFocusFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_More.ImageOffset = New System.Drawing.Point(0, 0)
+        Me.cmdMenu_More.ImageOver = Nothing
+        Me.cmdMenu_More.ImageOverFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_More.Location = New System.Drawing.Point(0, 311)
+        Me.cmdMenu_More.Margin = New System.Windows.Forms.Padding(0)
+        Me.cmdMenu_More.Name = "cmdMenu_More"
+        Me.cmdMenu_More.ShowFocus = False
+        Me.cmdMenu_More.Size = New System.Drawing.Size(169, 37)
+        Me.cmdMenu_More.SoundEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_More.SoundSystem = Namtuk.MyCommandButtonNET.ecSoundSystem.PlaySound_File
+        Me.cmdMenu_More.TabIndex = 37
+        Me.cmdMenu_More.Text = "And much more..."
+        Me.cmdMenu_More.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.cmdMenu_More.TextEffect = Namtuk.MyCommandButtonNET.ecTextEffect.none
+        Me.cmdMenu_More.TextEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_More.TextEffectSize = 1.0!
+        Me.cmdMenu_More.TextFadeCycle = -1
+        Me.cmdMenu_More.TextFadeEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_More.TextFadeSpeed = CType(10, Short)
+        Me.cmdMenu_More.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.cmdMenu_More.TextOffset = New System.Drawing.Point(5, 0)
+        Me.cmdMenu_More.ToggleValue = True
+        Me.cmdMenu_More.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info
+        Me.cmdMenu_More.ToolTipStyle = Namtuk.MyCommandButtonNET.emTooltipStyle.ToolTip
+        Me.cmdMenu_More.UseVisualStyleBackColor = False
+        '
+        'cmdMenu_ToolTip
+        '
+        Me.cmdMenu_ToolTip.Appearance = Namtuk.MyCommandButtonNET.ecAppearance.flat_black
+        Me.cmdMenu_ToolTip.AppearanceMode = Namtuk.MyCommandButtonNET.ecAppearanceMode.Check
+        Me.cmdMenu_ToolTip.AppearanceTheme = Namtuk.MyCommandButtonNET.ecAppearanceThemes.ecRecentBack
+        Me.cmdMenu_ToolTip.BackColor = System.Drawing.Color.FromArgb(CType(CType(248, Byte), Integer), CType(CType(155, Byte), Integer), CType(CType(27, Byte), Integer))
+        Me.cmdMenu_ToolTip.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(91, Byte), Integer))
+        Me.cmdMenu_ToolTip.BackColorDown = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(5, Byte), Integer))
+        Me.cmdMenu_ToolTip.BackColorFocus = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(103, Byte), Integer))
+        Me.cmdMenu_ToolTip.BackColorOver = System.Drawing.Color.FromArgb(CType(CType(246, Byte), Integer), CType(CType(159, Byte), Integer), CType(CType(21, Byte), Integer))
+        Me.cmdMenu_ToolTip.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.cmdMenu_ToolTip.BorderColor = System.Drawing.Color.FromArgb(CType(CType(196, Byte), Integer), CType(CType(98, Byte), Integer), CType(CType(17, Byte), Integer))
+        Me.cmdMenu_ToolTip.BorderDrawEvent = Namtuk.MyCommandButtonNET.ecEvents.Standard
+        Me.cmdMenu_ToolTip.DefaultThemes = Namtuk.MyCommandButtonNET.ecAppearanceThemesDefault.bureau_blue_gold
+        Me.cmdMenu_ToolTip.Depth = CType(2, Short)
+        Me.cmdMenu_ToolTip.DepthEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_ToolTip.DepthMode = Namtuk.MyCommandButtonNET.ecDepthMode.All_3D
+        Me.cmdMenu_ToolTip.DropDownPicture = Nothing
+        Me.cmdMenu_ToolTip.DropDownWidth = CType(18, Short)
+        Me.cmdMenu_ToolTip.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdMenu_ToolTip.ForeColor = System.Drawing.Color.Black
+        Me.cmdMenu_ToolTip.ForeColorDisabled = System.Drawing.SystemColors.GrayText
+        Me.cmdMenu_ToolTip.ForeColorDown = System.Drawing.Color.White
+        Me.cmdMenu_ToolTip.ForeColorFocus = System.Drawing.Color.White
+        Me.cmdMenu_ToolTip.ForeColorOver = System.Drawing.Color.White
+        Me.cmdMenu_ToolTip.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.cmdMenu_ToolTip.GradientType = Namtuk.MyCommandButtonNET.ecGradientType.back_single
+        Me.cmdMenu_ToolTip.Image = Nothing
+        Me.cmdMenu_ToolTip.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.cmdMenu_ToolTip.ImageDisabled = Nothing
+        Me.cmdMenu_ToolTip.ImageDisabledFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_ToolTip.ImageDown = Nothing
+        Me.cmdMenu_ToolTip.ImageDownFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_ToolTip.ImageEffect = Namtuk.MyCommandButtonNET.ecImageEffect.none
+        Me.cmdMenu_ToolTip.ImageEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_ToolTip.ImageFocus = Nothing
+        Me.cmdMenu_ToolTip.ImageFocusFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_ToolTip.ImageOffset = New System.Drawing.Point(0, 0)
+        Me.cmdMenu_ToolTip.ImageOver = Nothing
+        Me.cmdMenu_ToolTip.ImageOverFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_ToolTip.Location = New System.Drawing.Point(0, 274)
+        Me.cmdMenu_ToolTip.Margin = New System.Windows.Forms.Padding(0)
+        Me.cmdMenu_ToolTip.Name = "cmdMenu_ToolTip"
+        Me.cmdMenu_ToolTip.ShowFocus = False
+        Me.cmdMenu_ToolTip.Size = New System.Drawing.Size(169, 37)
+        Me.cmdMenu_ToolTip.SoundEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_ToolTip.SoundSystem = Namtuk.MyCommandButtonNET.ecSoundSystem.PlaySound_File
+        Me.cmdMenu_ToolTip.TabIndex = 36
+        Me.cmdMenu_ToolTip.Text = "Tooltip"
+        Me.cmdMenu_ToolTip.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.cmdMenu_ToolTip.TextEffect = Namtuk.MyCommandButtonNET.ecTextEffect.none
+        Me.cmdMenu_ToolTip.TextEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_ToolTip.TextEffectSize = 1.0!
+        Me.cmdMenu_ToolTip.TextFadeCycle = -1
+        Me.cmdMenu_ToolTip.TextFadeEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_ToolTip.TextFadeSpeed = CType(10, Short)
+        Me.cmdMenu_ToolTip.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.cmdMenu_ToolTip.TextOffset = New System.Drawing.Point(5, 0)
+        Me.cmdMenu_ToolTip.ToggleValue = True
+        Me.cmdMenu_ToolTip.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info
+        Me.cmdMenu_ToolTip.ToolTipStyle = Namtuk.MyCommandButtonNET.emTooltipStyle.ToolTip
+        Me.cmdMenu_ToolTip.UseVisualStyleBackColor = False
+        '
+        'cmdMenu_Text
+        '
+        Me.cmdMenu_Text.Appearance = Namtuk.MyCommandButtonNET.ecAppearance.flat_black
+        Me.cmdMenu_Text.AppearanceMode = Namtuk.MyCommandButtonNET.ecAppearanceMode.Check
+        Me.cmdMenu_Text.AppearanceTheme = Namtuk.MyCommandButtonNET.ecAppearanceThemes.ecRecentBack
+        Me.cmdMenu_Text.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.cmdMenu_Text.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(50, Byte), Integer), CType(CType(242, Byte), Integer), CType(CType(242, Byte), Integer))
+        Me.cmdMenu_Text.BackColorDown = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(5, Byte), Integer))
+        Me.cmdMenu_Text.BackColorFocus = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(103, Byte), Integer))
+        Me.cmdMenu_Text.BackColorOver = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(84, Byte), Integer), CType(CType(183, Byte), Integer))
+        Me.cmdMenu_Text.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.cmdMenu_Text.BorderColor = System.Drawing.Color.Teal
+        Me.cmdMenu_Text.BorderDrawEvent = Namtuk.MyCommandButtonNET.ecEvents.Standard
+        Me.cmdMenu_Text.DefaultThemes = Namtuk.MyCommandButtonNET.ecAppearanceThemesDefault.bureau_blue_gold
+        Me.cmdMenu_Text.Depth = CType(2, Short)
+        Me.cmdMenu_Text.DepthEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Text.DepthMode = Namtuk.MyCommandButtonNET.ecDepthMode.All_3D
+        Me.cmdMenu_Text.DropDownPicture = Nothing
+        Me.cmdMenu_Text.DropDownWidth = CType(18, Short)
+        Me.cmdMenu_Text.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdMenu_Text.ForeColor = System.Drawing.Color.Black
+        Me.cmdMenu_Text.ForeColorDisabled = System.Drawing.SystemColors.GrayText
+        Me.cmdMenu_Text.ForeColorDown = System.Drawing.Color.White
+        Me.cmdMenu_Text.ForeColorFocus = System.Drawing.SystemColors.ControlText
+        Me.cmdMenu_Text.ForeColorOver = System.Drawing.SystemColors.ControlText
+        Me.cmdMenu_Text.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.cmdMenu_Text.GradientType = Namtuk.MyCommandButtonNET.ecGradientType.back_single
+        Me.cmdMenu_Text.Image = Nothing
+        Me.cmdMenu_Text.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.cmdMenu_Text.ImageDisabled = Nothing
+        Me.cmdMenu_Text.ImageDisabledFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Text.ImageDown = Nothing
+        Me.cmdMenu_Text.ImageDownFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Text.ImageEffect = Namtuk.MyCommandButtonNET.ecImageEffect.none
+        Me.cmdMenu_Text.ImageEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Text.ImageFocus = Nothing
+        Me.cmdMenu_Text.ImageFocusFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Text.ImageOffset = New System.Drawing.Point(0, 0)
+        Me.cmdMenu_Text.ImageOver = Nothing
+        Me.cmdMenu_Text.ImageOverFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Text.Location = New System.Drawing.Point(0, 237)
+        Me.cmdMenu_Text.Margin = New System.Windows.Forms.Padding(0)
+        Me.cmdMenu_Text.Name = "cmdMenu_Text"
+        Me.cmdMenu_Text.ShowFocus = False
+        Me.cmdMenu_Text.Size = New System.Drawing.Size(169, 37)
+        Me.cmdMenu_Text.SoundEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Text.SoundSystem = Namtuk.MyCommandButtonNET.ecSoundSystem.PlaySound_File
+        Me.cmdMenu_Text.TabIndex = 35
+        Me.cmdMenu_Text.Text = "Effects on Text"
+        Me.cmdMenu_Text.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.cmdMenu_Text.TextEffect = Namtuk.MyCommandButtonNET.ecTextEffect.none
+        Me.cmdMenu_Text.TextEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Text.TextEffectSize = 1.0!
+        Me.cmdMenu_Text.TextFadeCycle = -1
+        Me.cmdMenu_Text.TextFadeEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Text.TextFadeSpeed = CType(10, Short)
+        Me.cmdMenu_Text.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.cmdMenu_Text.TextOffset = New System.Drawing.Point(5, 0)
+        Me.cmdMenu_Text.ToggleValue = True
+        Me.cmdMenu_Text.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info
+        Me.cmdMenu_Text.ToolTipStyle = Namtuk.MyCommandButtonNET.emTooltipStyle.ToolTip
+        Me.cmdMenu_Text.UseVisualStyleBackColor = False
+        '
+        'cmdMenu_Images
+        '
+        Me.cmdMenu_Images.Appearance = Namtuk.MyCommandButtonNET.ecAppearance.flat_black
+        Me.cmdMenu_Images.AppearanceMode = Namtuk.MyCommandButtonNET.ecAppearanceMode.Check
+        Me.cmdMenu_Images.AppearanceTheme = Namtuk.MyCommandButtonNET.ecAppearanceThemes.ecRecentBack
+        Me.cmdMenu_Images.BackColor = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(77, Byte), Integer), CType(CType(38, Byte), Integer))
+        Me.cmdMenu_Images.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(252, Byte), Integer), CType(CType(177, Byte), Integer), CType(CType(88, Byte), Integer))
+        Me.cmdMenu_Images.BackColorDown = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(5, Byte), Integer))
+        Me.cmdMenu_Images.BackColorFocus = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(103, Byte), Integer))
+        Me.cmdMenu_Images.BackColorOver = System.Drawing.Color.FromArgb(CType(CType(217, Byte), Integer), CType(CType(91, Byte), Integer), CType(CType(46, Byte), Integer))
+        Me.cmdMenu_Images.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.cmdMenu_Images.BorderColor = System.Drawing.Color.FromArgb(CType(CType(158, Byte), Integer), CType(CType(35, Byte), Integer), CType(CType(41, Byte), Integer))
+        Me.cmdMenu_Images.BorderDrawEvent = Namtuk.MyCommandButtonNET.ecEvents.Standard
+        Me.cmdMenu_Images.DefaultThemes = Namtuk.MyCommandButtonNET.ecAppearanceThemesDefault.bureau_blue_gold
+        Me.cmdMenu_Images.Depth = CType(2, Short)
+        Me.cmdMenu_Images.DepthEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Images.DepthMode = Namtuk.MyCommandButtonNET.ecDepthMode.All_3D
+        Me.cmdMenu_Images.DropDownPicture = Nothing
+        Me.cmdMenu_Images.DropDownWidth = CType(18, Short)
+        Me.cmdMenu_Images.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdMenu_Images.ForeColor = System.Drawing.Color.Black
+        Me.cmdMenu_Images.ForeColorDisabled = System.Drawing.SystemColors.GrayText
+        Me.cmdMenu_Images.ForeColorDown = System.Drawing.Color.White
+        Me.cmdMenu_Images.ForeColorFocus = System.Drawing.SystemColors.ControlText
+        Me.cmdMenu_Images.ForeColorOver = System.Drawing.SystemColors.ControlText
+        Me.cmdMenu_Images.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.cmdMenu_Images.GradientType = Namtuk.MyCommandButtonNET.ecGradientType.back_single
+        Me.cmdMenu_Images.Image = Nothing
+        Me.cmdMenu_Images.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.cmdMenu_Images.ImageDisabled = Nothing
+        Me.cmdMenu_Images.ImageDisabledFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Images.ImageDown = Nothing
+        Me.cmdMenu_Images.ImageDownFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Images.ImageEffect = Namtuk.MyCommandButtonNET.ecImageEffect.none
+        Me.cmdMenu_Images.ImageEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Images.ImageFocus = Nothing
+        Me.cmdMenu_Images.ImageFocusFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Images.ImageOffset = New System.Drawing.Point(0, 0)
+        Me.cmdMenu_Images.ImageOver = Nothing
+        Me.cmdMenu_Images.ImageOverFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Images.Location = New System.Drawing.Point(0, 200)
+        Me.cmdMenu_Images.Margin = New System.Windows.Forms.Padding(0)
+        Me.cmdMenu_Images.Name = "cmdMenu_Images"
+        Me.cmdMenu_Images.ShowFocus = False
+        Me.cmdMenu_Images.Size = New System.Drawing.Size(169, 37)
+        Me.cmdMenu_Images.SoundEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Images.SoundSystem = Namtuk.MyCommandButtonNET.ecSoundSystem.PlaySound_File
+        Me.cmdMenu_Images.TabIndex = 34
+        Me.cmdMenu_Images.Text = "Effects on Image"
+        Me.cmdMenu_Images.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.cmdMenu_Images.TextEffect = Namtuk.MyCommandButtonNET.ecTextEffect.none
+        Me.cmdMenu_Images.TextEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Images.TextEffectSize = 1.0!
+        Me.cmdMenu_Images.TextFadeCycle = -1
+        Me.cmdMenu_Images.TextFadeEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Images.TextFadeSpeed = CType(10, Short)
+        Me.cmdMenu_Images.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.cmdMenu_Images.TextOffset = New System.Drawing.Point(5, 0)
+        Me.cmdMenu_Images.ToggleValue = True
+        Me.cmdMenu_Images.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info
+        Me.cmdMenu_Images.ToolTipStyle = Namtuk.MyCommandButtonNET.emTooltipStyle.ToolTip
+        Me.cmdMenu_Images.UseVisualStyleBackColor = False
+        '
+        'cmdMenu_Type
+        '
+        Me.cmdMenu_Type.Appearance = Namtuk.MyCommandButtonNET.ecAppearance.flat_black
+        Me.cmdMenu_Type.AppearanceMode = Namtuk.MyCommandButtonNET.ecAppearanceMode.Check
+        Me.cmdMenu_Type.AppearanceTheme = Namtuk.MyCommandButtonNET.ecAppearanceThemes.ecRecentBack
+        Me.cmdMenu_Type.BackColor = System.Drawing.Color.FromArgb(CType(CType(248, Byte), Integer), CType(CType(155, Byte), Integer), CType(CType(27, Byte), Integer))
+        Me.cmdMenu_Type.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(228, Byte), Integer), CType(CType(91, Byte), Integer))
+        Me.cmdMenu_Type.BackColorDown = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(5, Byte), Integer))
+        Me.cmdMenu_Type.BackColorFocus = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(103, Byte), Integer))
+        Me.cmdMenu_Type.BackColorOver = System.Drawing.Color.FromArgb(CType(CType(246, Byte), Integer), CType(CType(159, Byte), Integer), CType(CType(21, Byte), Integer))
+        Me.cmdMenu_Type.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.cmdMenu_Type.BorderColor = System.Drawing.Color.FromArgb(CType(CType(196, Byte), Integer), CType(CType(98, Byte), Integer), CType(CType(17, Byte), Integer))
+        Me.cmdMenu_Type.BorderDrawEvent = Namtuk.MyCommandButtonNET.ecEvents.Standard
+        Me.cmdMenu_Type.DefaultThemes = Namtuk.MyCommandButtonNET.ecAppearanceThemesDefault.bureau_blue_gold
+        Me.cmdMenu_Type.Depth = CType(2, Short)
+        Me.cmdMenu_Type.DepthEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Type.DepthMode = Namtuk.MyCommandButtonNET.ecDepthMode.All_3D
+        Me.cmdMenu_Type.DropDownPicture = Nothing
+        Me.cmdMenu_Type.DropDownWidth = CType(18, Short)
+        Me.cmdMenu_Type.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdMenu_Type.ForeColor = System.Drawing.Color.Black
+        Me.cmdMenu_Type.ForeColorDisabled = System.Drawing.SystemColors.GrayText
+        Me.cmdMenu_Type.ForeColorDown = System.Drawing.Color.White
+        Me.cmdMenu_Type.ForeColorFocus = System.Drawing.SystemColors.ControlText
+        Me.cmdMenu_Type.ForeColorOver = System.Drawing.SystemColors.ControlText
+        Me.cmdMenu_Type.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.cmdMenu_Type.GradientType = Namtuk.MyCommandButtonNET.ecGradientType.back_single
+        Me.cmdMenu_Type.Image = Nothing
+        Me.cmdMenu_Type.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.cmdMenu_Type.ImageDisabled = Nothing
+        Me.cmdMenu_Type.ImageDisabledFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Type.ImageDown = Nothing
+        Me.cmdMenu_Type.ImageDownFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Type.ImageEffect = Namtuk.MyCommandButtonNET.ecImageEffect.none
+        Me.cmdMenu_Type.ImageEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Type.ImageFocus = Nothing
+        Me.cmdMenu_Type.ImageFocusFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Type.ImageOffset = New System.Drawing.Point(0, 0)
+        Me.cmdMenu_Type.ImageOver = Nothing
+        Me.cmdMenu_Type.ImageOverFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_Type.Location = New System.Drawing.Point(0, 163)
+        Me.cmdMenu_Type.Margin = New System.Windows.Forms.Padding(0)
+        Me.cmdMenu_Type.Name = "cmdMenu_Type"
+        Me.cmdMenu_Type.ShowFocus = False
+        Me.cmdMenu_Type.Size = New System.Drawing.Size(169, 37)
+        Me.cmdMenu_Type.SoundEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Type.SoundSystem = Namtuk.MyCommandButtonNET.ecSoundSystem.PlaySound_File
+        Me.cmdMenu_Type.TabIndex = 33
+        Me.cmdMenu_Type.Text = "Button types"
+        Me.cmdMenu_Type.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.cmdMenu_Type.TextEffect = Namtuk.MyCommandButtonNET.ecTextEffect.none
+        Me.cmdMenu_Type.TextEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Type.TextEffectSize = 1.0!
+        Me.cmdMenu_Type.TextFadeCycle = -1
+        Me.cmdMenu_Type.TextFadeEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Type.TextFadeSpeed = CType(10, Short)
+        Me.cmdMenu_Type.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.cmdMenu_Type.TextOffset = New System.Drawing.Point(5, 0)
+        Me.cmdMenu_Type.ToggleValue = True
+        Me.cmdMenu_Type.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info
+        Me.cmdMenu_Type.ToolTipStyle = Namtuk.MyCommandButtonNET.emTooltipStyle.ToolTip
+        Me.cmdMenu_Type.UseVisualStyleBackColor = False
+        '
+        'cmdMenu_AppearanceV2
+        '
+        Me.cmdMenu_AppearanceV2.Appearance = Namtuk.MyCommandButtonNET.ecAppearance.flat_black
+        Me.cmdMenu_AppearanceV2.AppearanceMode = Namtuk.MyCommandButtonNET.ecAppearanceMode.Check
+        Me.cmdMenu_AppearanceV2.AppearanceTheme = Namtuk.MyCommandButtonNET.ecAppearanceThemes.ecRecentBack
+        Me.cmdMenu_AppearanceV2.BackColor = System.Drawing.Color.FromArgb(CType(CType(179, Byte), Integer), CType(CType(4, Byte), Integer), CType(CType(73, Byte), Integer))
+        Me.cmdMenu_AppearanceV2.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(241, Byte), Integer), CType(CType(107, Byte), Integer), CType(CType(152, Byte), Integer))
+        Me.cmdMenu_AppearanceV2.BackColorDown = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(121, Byte), Integer))
+        Me.cmdMenu_AppearanceV2.BackColorFocus = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(121, Byte), Integer))
+        Me.cmdMenu_AppearanceV2.BackColorOver = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(121, Byte), Integer))
+        Me.cmdMenu_AppearanceV2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.cmdMenu_AppearanceV2.BorderColor = System.Drawing.Color.FromArgb(CType(CType(148, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(63, Byte), Integer))
+        Me.cmdMenu_AppearanceV2.BorderDrawEvent = Namtuk.MyCommandButtonNET.ecEvents.Standard
+        Me.cmdMenu_AppearanceV2.DefaultThemes = Namtuk.MyCommandButtonNET.ecAppearanceThemesDefault.bureau_blue_gold
+        Me.cmdMenu_AppearanceV2.Depth = CType(2, Short)
+        Me.cmdMenu_AppearanceV2.DepthEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_AppearanceV2.DepthMode = Namtuk.MyCommandButtonNET.ecDepthMode.All_3D
+        Me.cmdMenu_AppearanceV2.DropDownPicture = Nothing
+        Me.cmdMenu_AppearanceV2.DropDownWidth = CType(18, Short)
+        Me.cmdMenu_AppearanceV2.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdMenu_AppearanceV2.ForeColor = System.Drawing.Color.Black
+        Me.cmdMenu_AppearanceV2.ForeColorDisabled = System.Drawing.SystemColors.GrayText
+        Me.cmdMenu_AppearanceV2.ForeColorDown = System.Drawing.Color.White
+        Me.cmdMenu_AppearanceV2.ForeColorFocus = System.Drawing.SystemColors.ControlText
+        Me.cmdMenu_AppearanceV2.ForeColorOver = System.Drawing.SystemColors.ControlText
+        Me.cmdMenu_AppearanceV2.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.cmdMenu_AppearanceV2.GradientType = Namtuk.MyCommandButtonNET.ecGradientType.back_single
+        Me.cmdMenu_AppearanceV2.Image = Nothing
+        Me.cmdMenu_AppearanceV2.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.cmdMenu_AppearanceV2.ImageDisabled = Nothing
+        Me.cmdMenu_AppearanceV2.ImageDisabledFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_AppearanceV2.ImageDown = Nothing
+        Me.cmdMenu_AppearanceV2.ImageDownFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_AppearanceV2.ImageEffect = Namtuk.MyCommandButtonNET.ecImageEffect.none
+        Me.cmdMenu_AppearanceV2.ImageEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_AppearanceV2.ImageFocus = Nothing
+        Me.cmdMenu_AppearanceV2.ImageFocusFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_AppearanceV2.ImageOffset = New System.Drawing.Point(-10, 0)
+        Me.cmdMenu_AppearanceV2.ImageOver = Nothing
+        Me.cmdMenu_AppearanceV2.ImageOverFilter = Namtuk.MyCommandButtonNET.ecImageFilter.none
+        Me.cmdMenu_AppearanceV2.Location = New System.Drawing.Point(-3, 89)
+        Me.cmdMenu_AppearanceV2.Margin = New System.Windows.Forms.Padding(0)
+        Me.cmdMenu_AppearanceV2.Name = "cmdMenu_AppearanceV2"
+        Me.cmdMenu_AppearanceV2.ShowFocus = False
+        Me.cmdMenu_AppearanceV2.Size = New System.Drawing.Size(172, 37)
+        Me.cmdMenu_AppearanceV2.SoundEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_AppearanceV2.SoundSystem = Namtuk.MyCommandButtonNET.ecSoundSystem.PlaySound_File
+        Me.cmdMenu_AppearanceV2.TabIndex = 29
+        Me.cmdMenu_AppearanceV2.Text = "New Appearances V2"
+        Me.cmdMenu_AppearanceV2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.cmdMenu_AppearanceV2.TextEffect = Namtuk.MyCommandButtonNET.ecTextEffect.none
+        Me.cmdMenu_AppearanceV2.TextEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_AppearanceV2.TextEffectSize = 1.0!
+        Me.cmdMenu_AppearanceV2.TextFadeCycle = -1
+        Me.cmdMenu_AppearanceV2.TextFadeEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_AppearanceV2.TextFadeSpeed = CType(10, Short)
+        Me.cmdMenu_AppearanceV2.TextOffset = New System.Drawing.Point(5, 0)
+        Me.cmdMenu_AppearanceV2.ToggleValue = True
+        Me.cmdMenu_AppearanceV2.ToolTipIcon = System.Windows.Forms.ToolTipIcon.Info
+        Me.cmdMenu_AppearanceV2.ToolTipStyle = Namtuk.MyCommandButtonNET.emTooltipStyle.ToolTip
+        Me.cmdMenu_AppearanceV2.UseVisualStyleBackColor = False
+        '
+        'cmdMenu_Main
+        '
+        Me.cmdMenu_Main.Appearance = Namtuk.MyCommandButtonNET.ecAppearance.flat_black
+        Me.cmdMenu_Main.AppearanceMode = Namtuk.MyCommandButtonNET.ecAppearanceMode.Check
+        Me.cmdMenu_Main.AppearanceTheme = Namtuk.MyCommandButtonNET.ecAppearanceThemes.ecRecentBack
+        Me.cmdMenu_Main.BackColor = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(84, Byte), Integer), CType(CType(183, Byte), Integer))
+        Me.cmdMenu_Main.BackColorDisabled = System.Drawing.Color.FromArgb(CType(CType(98, Byte), Integer), CType(CType(169, Byte), Integer), CType(CType(248, Byte), Integer))
+        Me.cmdMenu_Main.BackColorDown = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(141, Byte), Integer), CType(CType(5, Byte), Integer))
+        Me.cmdMenu_Main.BackColorFocus = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(103, Byte), Integer))
+        Me.cmdMenu_Main.BackColorOver = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(84, Byte), Integer), CType(CType(183, Byte), Integer))
+        Me.cmdMenu_Main.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
+        Me.cmdMenu_Main.BorderColor = System.Drawing.Color.FromArgb(CType(CType(30, Byte), Integer), CType(CType(70, Byte), Integer), CType(CType(160, Byte), Integer))
+        Me.cmdMenu_Main.BorderDrawEvent = Namtuk.MyCommandButtonNET.ecEvents.Standard
+        Me.cmdMenu_Main.DefaultThemes = Namtuk.MyCommandButtonNET.ecAppearanceThemesDefault.bureau_blue_gold
+        Me.cmdMenu_Main.Depth = CType(2, Short)
+        Me.cmdMenu_Main.DepthEvent = Namtuk.MyCommandButtonNET.ecEvents.MouseClick
+        Me.cmdMenu_Main.DepthMode = Namtuk.MyCommandButtonNET.ecDepthMode.All_3D
+        Me.cmdMenu_Main.DropDownPicture = Nothing
+        Me.cmdMenu_Main.DropDownWidth = CType(18, Short)
+        Me.cmdMenu_Main.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdMenu_Main.ForeColor = System.Drawing.Color.Black
+        Me.cmdMenu_Main.ForeColorDisabled = System.Drawing.SystemColors.GrayText
+        Me.cmdMenu_Main.ForeColorDown = System.Drawing.Color.White
+        Me.cmdMenu_Main.ForeColorFocus = System.Drawing.SystemColors.ControlText
+        Me.cmdMenu_Main.ForeColorOver = System.Drawing.SystemColors.ControlText
+        Me.cmdMenu_Main.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.cmdMenu_Main.GradientType = Namtuk.MyCommandButtonNET.ecGradientType.back_single
+        Me.cmdMenu_Main.Image = Nothing
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+        InitializeComponentPart6()
+        InitializeComponentPart7()
+        InitializeComponentPart8()
+    End Sub 'InitializeComponent
+
+End Class
