@@ -5,7 +5,6 @@ using System.Windows.Forms;
 using System.Resources;
 using System.Drawing.Drawing2D;
 using MyCommandButton_CSHARP_Sample.Properties;
-using Namtuk.MyCommandButtonNET;
 
 
 namespace MyCommandButton_CSHARP_Sample

@@ -1,7 +1,6 @@
 using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
-using Namtuk.MyCommandButtonNET;
 
 namespace MyCommandButton_CSHARP_Sample
 {
@@ -878,7 +877,7 @@ namespace MyCommandButton_CSHARP_Sample
             this.MyCommandButtonNET75.SoundSystem = Namtuk.MyCommandButtonNET.ecSoundSystem.EDGE;
             this.MyCommandButtonNET75.TabIndex = 28;
             this.MyCommandButtonNET75.Text = "Fashion";
-            this.MyCommandButtonNET75.TextEffect = Namtuk.MyCommandButtonNET.ecTextEffect.SHADOW;
+            this.MyCommandButtonNET75.TextEffect = Namtuk.MyCommandButtonNET.ecTextEffect.emEffect3D_L2;
             this.MyCommandButtonNET75.TextEffectEvent = Namtuk.MyCommandButtonNET.ecEvents.ALWAYS;
             this.MyCommandButtonNET75.TextEffectSize = 1.5F;
             this.MyCommandButtonNET75.TextFadeCycle = ((short)(-1));
