@@ -29,6 +29,20 @@ Partial Public Class frmMain2
     Friend WithEvents lblImage_Intro As System.Windows.Forms.Label
 
     ''' <summary>
+    ''' Section identifiers, one per panel; the same as the C# sample's frmMain2.ecFrame.
+    ''' </summary>
+    Public Enum ecFrame
+        ecMain = 0
+        ecAppearanceV2
+        ecAppearance
+        ecMode
+        ecImage
+        ecText
+        ecToolTip
+        ecOther
+    End Enum
+
+    ''' <summary>
     ''' Field initializers run before the rest of the constructor body, so the current frame is
     ''' already ecMain by the time InitializeComponent builds the controls.
     ''' </summary>

@@ -26,7 +26,8 @@ public class frmMain2Tests
                     form.Close();
             };
             Application.Idle += idle;
-            typeof(frmMain2).Assembly.EntryPoint.Invoke(null, null);
+            try { typeof(frmMain2).Assembly.EntryPoint.Invoke(null, null); }
+            catch (Exception ex) { failure = ExceptionDispatchInfo.Capture(ex); }
         });
         thread.SetApartmentState(ApartmentState.STA);
         thread.Start();
