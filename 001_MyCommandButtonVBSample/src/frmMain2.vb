@@ -56,6 +56,112 @@ Partial Public Class frmMain2
         InitializeComponent()
     End Sub
 
+    Private Sub frmMain2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        mDisplayFrame()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the one panel selected by _FrameId and toggles on its menu button, after clearing
+    ''' every panel and toggle, so at most one pair is ever on.
+    ''' </summary>
+    Private Sub mDisplayFrame()
+        pnlMain.Visible = False
+        pnlAppearanceV1.Visible = False
+        pnlAppearanceV2.Visible = False
+        pnlMode.Visible = False
+        pnlImage.Visible = False
+        pnlText.Visible = False
+        pnlToolTip.Visible = False
+        pnlOther.Visible = False
+
+        cmdMenu_Main.ToggleValue = False
+        cmdMenu_AppearanceV1.ToggleValue = False
+        cmdMenu_AppearanceV2.ToggleValue = False
+        cmdMenu_Type.ToggleValue = False
+        cmdMenu_Images.ToggleValue = False
+        cmdMenu_Text.ToggleValue = False
+        cmdMenu_ToolTip.ToggleValue = False
+        cmdMenu_More.ToggleValue = False
+
+        Select Case _FrameId
+            Case ecFrame.ecMain
+                pnlMain.Visible = True
+                cmdMenu_Main.ToggleValue = True
+            Case ecFrame.ecAppearance
+                pnlAppearanceV1.Visible = True
+                cmdMenu_AppearanceV1.ToggleValue = True
+            Case ecFrame.ecAppearanceV2
+                pnlAppearanceV2.Visible = True
+                cmdMenu_AppearanceV2.ToggleValue = True
+            Case ecFrame.ecMode
+                pnlMode.Visible = True
+                cmdMenu_Type.ToggleValue = True
+            Case ecFrame.ecImage
+                pnlImage.Visible = True
+                cmdMenu_Images.ToggleValue = True
+            Case ecFrame.ecText
+                pnlText.Visible = True
+                cmdMenu_Text.ToggleValue = True
+            Case ecFrame.ecToolTip
+                pnlToolTip.Visible = True
+                cmdMenu_ToolTip.ToggleValue = True
+            Case ecFrame.ecOther
+                pnlOther.Visible = True
+                cmdMenu_More.ToggleValue = True
+        End Select
+    End Sub
+
+    Private Sub cmdMenu_Main_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMenu_Main.Click
+        _FrameId = ecFrame.ecMain
+        mDisplayFrame()
+    End Sub
+
+    Private Sub cmdMenu_AppearanceV1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMenu_AppearanceV1.Click
+        _FrameId = ecFrame.ecAppearance
+        mDisplayFrame()
+    End Sub
+
+    Private Sub cmdMenu_AppearanceV2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMenu_AppearanceV2.Click
+        _FrameId = ecFrame.ecAppearanceV2
+        mDisplayFrame()
+    End Sub
+
+    Private Sub cmdMenu_Type_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMenu_Type.Click
+        _FrameId = ecFrame.ecMode
+        mDisplayFrame()
+    End Sub
+
+    Private Sub cmdMenu_Images_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMenu_Images.Click
+        _FrameId = ecFrame.ecImage
+        mDisplayFrame()
+    End Sub
+
+    Private Sub cmdMenu_Text_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMenu_Text.Click
+        _FrameId = ecFrame.ecText
+        mDisplayFrame()
+    End Sub
+
+    Private Sub cmdMenu_ToolTip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMenu_ToolTip.Click
+        _FrameId = ecFrame.ecToolTip
+        mDisplayFrame()
+    End Sub
+
+    Private Sub cmdMenu_More_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMenu_More.Click
+        _FrameId = ecFrame.ecOther
+        mDisplayFrame()
+    End Sub
+
+    Private Sub cmdQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdQuit.Click
+        System.Windows.Forms.Application.Exit()
+    End Sub
+
+    ''' <summary>
+    ''' The price list and the source link open the same vendor page.
+    ''' </summary>
+    Private Sub cmdMenu_Order_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMenu_Order.Click, lblMain_Source.LinkClicked
+        System.Diagnostics.Process.Start("http://www.vendor.example/mycommandbutton_DOTNET.aspx")
+    End Sub
+
     'Form reemplaza a Dispose para limpiar la lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -43,4 +43,47 @@ Public Class frmMain2Tests
             End Sub)
     End Sub
 
+    Private Shared Sub AssertShown(form As frmMain2, panel As Panel, menu As Namtuk.MyCommandButtonNET)
+        For Each other In {form.pnlMain, form.pnlAppearanceV1, form.pnlAppearanceV2, form.pnlMode, form.pnlImage, form.pnlText, form.pnlToolTip, form.pnlOther}
+            Assert.True(other.Visible = (other Is panel), other.Name & " visible: " & other.Visible)
+        Next
+        For Each other In {form.cmdMenu_Main, form.cmdMenu_AppearanceV1, form.cmdMenu_AppearanceV2, form.cmdMenu_Type, form.cmdMenu_Images, form.cmdMenu_Text, form.cmdMenu_ToolTip, form.cmdMenu_More}
+            Assert.True(other.ToggleValue = (other Is menu), other.Name & " toggled: " & other.ToggleValue)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub OpensOnTheMainPanel()
+        RunProgram(Sub(form) AssertShown(form, form.pnlMain, form.cmdMenu_Main))
+    End Sub
+
+    <Fact>
+    Public Sub EachMenuButtonShowsItsOwnPanel()
+        RunProgram(
+            Sub(form)
+                Dim pairs = {
+                    Tuple.Create(form.cmdMenu_AppearanceV1, form.pnlAppearanceV1),
+                    Tuple.Create(form.cmdMenu_AppearanceV2, form.pnlAppearanceV2),
+                    Tuple.Create(form.cmdMenu_Type, form.pnlMode),
+                    Tuple.Create(form.cmdMenu_Images, form.pnlImage),
+                    Tuple.Create(form.cmdMenu_Text, form.pnlText),
+                    Tuple.Create(form.cmdMenu_ToolTip, form.pnlToolTip),
+                    Tuple.Create(form.cmdMenu_More, form.pnlOther),
+                    Tuple.Create(form.cmdMenu_Main, form.pnlMain)}
+                For Each pair In pairs
+                    pair.Item1.PerformClick()
+                    AssertShown(form, pair.Item2, pair.Item1)
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub QuitEndsTheProgram()
+        RunProgram(
+            Sub(form)
+                form.cmdQuit.PerformClick()
+                Assert.True(form.IsDisposed)
+            End Sub)
+    End Sub
+
 End Class
