@@ -288,11 +288,12 @@ namespace Namtuk
                 g.DrawRectangle(border, 0, 0, bounds.Width - 1, bounds.Height - 1);
             }
 
-            if (image != null)
+            if (image != null && ImageStretch)
+                g.DrawImage(image, bounds);
+            else if (image != null)
             {
-                Rectangle place = ImageStretch ? bounds : Place(image.Size, ImageAlign, area);
-                if (!ImageStretch)
-                    place.Offset(ImageOffset);
+                Rectangle place = Place(image.Size, ImageAlign, area);
+                place.Offset(ImageOffset);
                 g.DrawImage(image, place);
             }
 
