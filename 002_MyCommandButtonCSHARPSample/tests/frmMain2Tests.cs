@@ -76,6 +76,21 @@ public class frmMain2Tests
     }
 
     [Fact]
+    public void APushButtonLeftToggledOnIsNotDrawnPressed()
+    {
+        RunProgram(form =>
+        {
+            form.cmdMenu_AppearanceV2.PerformClick();
+            var button = form.MyCommandButtonNET23;
+            using (var picture = new System.Drawing.Bitmap(button.Width, button.Height))
+            {
+                button.DrawToBitmap(picture, new System.Drawing.Rectangle(0, 0, button.Width, button.Height));
+                Assert.Equal(button.BackColor.ToArgb(), picture.GetPixel(3, 3).ToArgb());
+            }
+        });
+    }
+
+    [Fact]
     public void QuitEndsTheProgram()
     {
         RunProgram(form =>

@@ -256,7 +256,7 @@ namespace Namtuk
             Color back, fore;
             Image image;
             if (!Enabled) { back = BackColorDisabled; fore = ForeColorDisabled; image = ImageDisabled; }
-            else if (_pressed || ToggleValue) { back = BackColorDown; fore = ForeColorDown; image = ImageDown; }
+            else if (_pressed || (IsToggle && ToggleValue)) { back = BackColorDown; fore = ForeColorDown; image = ImageDown; }
             else if (_over) { back = BackColorOver; fore = ForeColorOver; image = ImageOver; }
             else if (Focused) { back = BackColorFocus; fore = ForeColorFocus; image = ImageFocus; }
             else { back = BackColor; fore = ForeColor; image = null; }
